@@ -35,23 +35,19 @@ uint64_t CAN_GetDllVersion(void) { return 0x0001000000000000ULL; } /* 1.0.0.0, 1
 
 int32_t CAN_TotalBoard(void) { return 1; }
 
-int32_t CAN_Init(uint8_t board, uint8_t port)
+/* Sets the port's state and drops the frames it holds. */
+static int restart(uint8_t board, uint8_t port, int state)
 {
     int p, ret = find(board, port, &p);
     if (ret) return ret;
-    ports[p].state = INITIALISED;
+    ports[p].state = state;
     ports[p].count = 0;
     return CAN_OK;
 }
 
-int32_t CAN_Reset(uint8_t board, uint8_t port)
-{
-    int p, ret = find(board, port, &p);
-    if (ret) return ret;
-    ports[p].state = CLOSED;
-    ports[p].count = 0;
-    return CAN_OK;
-}
+int32_t CAN_Init(uint8_t board, uint8_t port) { return restart(board, port, INITIALISED); }
+
+int32_t CAN_Reset(uint8_t board, uint8_t port) { return restart(board, port, CLOSED); }
 
 int32_t CAN_ConfigWithoutStructure(uint8_t board, uint8_t port, uint32_t code, uint32_t mask, uint8_t baud)
 {

@@ -107,7 +107,7 @@ Public Class Form1Tests
     Public Sub Receive_AddsAtMostOneFrameAPollAndNumbersThePolls()
         Open("2")
         Open("1")
-        Assert.Empty(ReceiveOnPort2(1, seconds:=0.3))
+        Assert.Empty(ReceiveOnPort2(1, seconds:=0.5))
         SendOnPort1("10")
         SendOnPort1("20")
         Dim rows As String()() = ReceiveOnPort2(2)

@@ -32,8 +32,8 @@ Public Class Form1
     End Sub
 
     Private Sub OpenCAN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenCAN.Click
-        Dim ret As Integer = CAN200.CAN_Init(Convert.ToByte(txtBoard.Text), Convert.ToByte(txtPort.Text))
         Try
+            Dim ret As Integer = CAN200.CAN_Init(Convert.ToByte(txtBoard.Text), Convert.ToByte(txtPort.Text))
 
             ' Each AC and AM box must hold two hex digits so it keeps its byte place, AC3 and AM3
             ' highest. Example: "12","34","56","78" gives 0x12345678. The baud value is the list
@@ -45,25 +45,29 @@ Public Class Form1
     End Sub
 
     Private Sub CloseCAN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseCAN.Click
-        CAN200.CAN_Reset(Convert.ToByte(txtBoard.Text), Convert.ToByte(txtPort.Text))
+        Try
+            CAN200.CAN_Reset(Convert.ToByte(txtBoard.Text), Convert.ToByte(txtPort.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.ToString)
+        End Try
     End Sub
 
     Private Sub Send_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Send.Click
         Dim ArrData(7) As Byte
         Dim MsgId As UInt32
 
-        ' ID, RTR and data are read as hex, while Mode and DLC are read as decimal.
-        MsgId = Convert.ToUInt32(txtID.Text, 16)
-
-        ArrData(0) = Convert.ToByte(txtD0.Text, 16)
-        ArrData(1) = Convert.ToByte(txtD1.Text, 16)
-        ArrData(2) = Convert.ToByte(txtD2.Text, 16)
-        ArrData(3) = Convert.ToByte(txtD3.Text, 16)
-        ArrData(4) = Convert.ToByte(txtD4.Text, 16)
-        ArrData(5) = Convert.ToByte(txtD5.Text, 16)
-        ArrData(6) = Convert.ToByte(txtD6.Text, 16)
-        ArrData(7) = Convert.ToByte(txtD7.Text, 16)
         Try
+            ' ID, RTR and data are read as hex, while Mode and DLC are read as decimal.
+            MsgId = Convert.ToUInt32(txtID.Text, 16)
+
+            ArrData(0) = Convert.ToByte(txtD0.Text, 16)
+            ArrData(1) = Convert.ToByte(txtD1.Text, 16)
+            ArrData(2) = Convert.ToByte(txtD2.Text, 16)
+            ArrData(3) = Convert.ToByte(txtD3.Text, 16)
+            ArrData(4) = Convert.ToByte(txtD4.Text, 16)
+            ArrData(5) = Convert.ToByte(txtD5.Text, 16)
+            ArrData(6) = Convert.ToByte(txtD6.Text, 16)
+            ArrData(7) = Convert.ToByte(txtD7.Text, 16)
             ' All eight data bytes are always passed, whatever the DLC.
             Dim ret As Integer = CAN200.CAN_SendMsgWithOutStruct(Convert.ToByte(txtBoard.Text), Convert.ToByte(txtPort.Text), Convert.ToByte(txtMode.Text), MsgId, Convert.ToByte(txtRTR.Text, 16), Convert.ToByte(txtDLC.Text), ArrData)
         Catch ex As Exception

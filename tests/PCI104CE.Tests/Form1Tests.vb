@@ -129,6 +129,32 @@ Public Class Form1Tests
         Assert.Empty(Tick(1, 0.5))
     End Sub
 
+    ' Closes each message box that the action makes the form show, and counts them.
+    Private Function MessageBoxesShownBy(action As Action) As Integer
+        Dim shown As Integer = 0
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            shown += 1
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub BlankBoxes_ShowTheErrorOnceInsteadOfEndingTheProgram()
+        form.txtBoard.Text = ""
+        Assert.Equal(1, MessageBoxesShownBy(AddressOf form.OpenCAN.PerformClick))
+        Assert.Equal(1, MessageBoxesShownBy(AddressOf form.CloseCAN.PerformClick))
+        form.txtBoard.Text = "0"
+        form.txtID.Text = ""
+        Assert.Equal(1, MessageBoxesShownBy(AddressOf form.Send.PerformClick))
+    End Sub
+
     <Fact>
     Public Sub Wrapper_GivesTheBoardCountAndTheDriversVersion()
         Assert.Equal(1, CAN200.CAN_TotalBoard())

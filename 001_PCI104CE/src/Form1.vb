@@ -110,6 +110,7 @@ Public Class Form1
             ' Counts every poll, not just received frames, so the NO. column can skip numbers.
             i = i + 1
         Catch ex As Exception
+            Timer1.Enabled = False
             MessageBox.Show(ex.ToString)
         End Try
     End Sub

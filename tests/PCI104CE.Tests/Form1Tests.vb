@@ -150,6 +150,7 @@ Public Class Form1Tests
         form.txtBoard.Text = ""
         Assert.Equal(1, MessageBoxesShownBy(AddressOf form.OpenCAN.PerformClick))
         Assert.Equal(1, MessageBoxesShownBy(AddressOf form.CloseCAN.PerformClick))
+        Assert.Equal(1, MessageBoxesShownBy(Sub() ReceiveOnPort2(1, seconds:=0.5)))
         form.txtBoard.Text = "0"
         form.txtID.Text = ""
         Assert.Equal(1, MessageBoxesShownBy(AddressOf form.Send.PerformClick))

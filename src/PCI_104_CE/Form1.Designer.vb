@@ -73,7 +73,7 @@ Partial Class Form1
     Friend WithEvents txtD5 As System.Windows.Forms.TextBox
     Friend WithEvents txtD6 As System.Windows.Forms.TextBox
     Friend WithEvents txtD7 As System.Windows.Forms.TextBox
-    Friend WithEvents pnl As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents txtD3 As System.Windows.Forms.TextBox
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -142,7 +142,7 @@ Partial Class Form1
         Me.Label22 = New System.Windows.Forms.Label
         Me.Label21 = New System.Windows.Forms.Label
         Me.Label20 = New System.Windows.Forms.Label
-        Me.pnl = New System.Windows.Forms.Label
+        Me.Label19 = New System.Windows.Forms.Label
         Me.Label18 = New System.Windows.Forms.Label
         Me.Label17 = New System.Windows.Forms.Label
         Me.Label16 = New System.Windows.Forms.Label
@@ -465,7 +465,7 @@ Partial Class Form1
         Me.Panel3.Controls.Add(Me.Label22)
         Me.Panel3.Controls.Add(Me.Label21)
         Me.Panel3.Controls.Add(Me.Label20)
-        Me.Panel3.Controls.Add(Me.pnl)
+        Me.Panel3.Controls.Add(Me.Label19)
         Me.Panel3.Controls.Add(Me.Label18)
         Me.Panel3.Controls.Add(Me.Label17)
         Me.Panel3.Controls.Add(Me.Label16)
@@ -573,11 +573,11 @@ Partial Class Form1
         Me.Label20.Size = New System.Drawing.Size(32, 16)
         Me.Label20.Text = "D4"
         '
-        'pnl
+        'Label19
         '
-        Me.pnl.Location = New System.Drawing.Point(328, 8)
-        Me.pnl.Size = New System.Drawing.Size(24, 16)
-        Me.pnl.Text = "D3"
+        Me.Label19.Location = New System.Drawing.Point(328, 8)
+        Me.Label19.Size = New System.Drawing.Size(24, 16)
+        Me.Label19.Text = "D3"
         '
         'Label18
         '
